@@ -1,0 +1,3 @@
+Public Class Address
+
+End Class

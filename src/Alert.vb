@@ -1,0 +1,3 @@
+Public Class Alert
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ProjectForm
+
+End Class
