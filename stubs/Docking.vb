@@ -56,11 +56,11 @@ Namespace Crom.Controls.Docking
         ''' <summary>Takes the form in as a child inside a pane with a caption; DockForm places it.</summary>
         Public Function Add(ByVal form As Form, ByVal allowedDock As zAllowedDock, ByVal id As Guid) As DockableFormInfo
             Dim info As New DockableFormInfo(form)
-            Dim caption As New Label With {.Text = form.Text, .Dock = DockStyle.Top, .Height = 18, _
+            Dim caption As New Label With {.Text = form.Text, .Dock = DockStyle.Top, .Height = 20, _
                 .BackColor = SystemColors.ActiveCaption, .ForeColor = SystemColors.ActiveCaptionText, _
                 .TextAlign = ContentAlignment.MiddleLeft}
-            Dim closeButton As New Button With {.Text = "x", .Dock = DockStyle.Right, .Width = 18, _
-                .FlatStyle = FlatStyle.Flat}
+            Dim closeButton As New Button With {.Text = "x", .Dock = DockStyle.Right, .Width = 20, _
+                .BackColor = SystemColors.Control, .ForeColor = SystemColors.ControlText, .Font = New Font(Font.FontFamily, 6.0!)}
             caption.Controls.Add(closeButton)
             AddHandler closeButton.Click, Sub() CloseForm(info)
             AddHandler caption.MouseUp, _
