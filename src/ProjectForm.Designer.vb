@@ -32,6 +32,9 @@ Partial Class ProjectForm
         Me.Name_EnTextBox = New System.Windows.Forms.TextBox()
         Me.Folder_IconTextBox = New System.Windows.Forms.TextBox()
         Me.Folder_ImageTextBox = New System.Windows.Forms.TextBox()
+        Me.ButtonAddGroup = New System.Windows.Forms.Button()
+        Me.ButtonAddCategory = New System.Windows.Forms.Button()
+        Me.TreeView1 = New System.Windows.Forms.TreeView()
         CType(Me.ProjectDataBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -108,11 +111,43 @@ Partial Class ProjectForm
         Me.Folder_ImageTextBox.Size = New System.Drawing.Size(127, 20)
         Me.Folder_ImageTextBox.TabIndex = 3
         '
+        'ButtonAddGroup
+        '
+        Me.ButtonAddGroup.Location = New System.Drawing.Point(3, 110)
+        Me.ButtonAddGroup.Name = "ButtonAddGroup"
+        Me.ButtonAddGroup.Size = New System.Drawing.Size(120, 23)
+        Me.ButtonAddGroup.TabIndex = 4
+        Me.ButtonAddGroup.Text = "Добавить группу"
+        Me.ButtonAddGroup.UseVisualStyleBackColor = True
+        '
+        'ButtonAddCategory
+        '
+        Me.ButtonAddCategory.Location = New System.Drawing.Point(126, 110)
+        Me.ButtonAddCategory.Name = "ButtonAddCategory"
+        Me.ButtonAddCategory.Size = New System.Drawing.Size(121, 23)
+        Me.ButtonAddCategory.TabIndex = 5
+        Me.ButtonAddCategory.Text = "Добавить категорию"
+        Me.ButtonAddCategory.UseVisualStyleBackColor = True
+        '
+        'TreeView1
+        '
+        Me.TreeView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TreeView1.HideSelection = False
+        Me.TreeView1.Location = New System.Drawing.Point(3, 139)
+        Me.TreeView1.Name = "TreeView1"
+        Me.TreeView1.Size = New System.Drawing.Size(244, 178)
+        Me.TreeView1.TabIndex = 6
+        '
         'ProjectForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(250, 320)
+        Me.Controls.Add(Me.TreeView1)
+        Me.Controls.Add(Me.ButtonAddCategory)
+        Me.Controls.Add(Me.ButtonAddGroup)
         Me.Controls.Add(Me.Folder_ImageTextBox)
         Me.Controls.Add(Me.Folder_IconTextBox)
         Me.Controls.Add(Me.Name_EnTextBox)
@@ -139,4 +174,7 @@ Partial Class ProjectForm
     Friend WithEvents Name_EnTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Folder_IconTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Folder_ImageTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonAddGroup As System.Windows.Forms.Button
+    Friend WithEvents ButtonAddCategory As System.Windows.Forms.Button
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
 End Class

@@ -44,6 +44,13 @@ Module Program
         Return message
     End Function
 
+    ''' <summary>Opens an auto-hidden panel as a user does, by clicking its tab at the window's edge.</summary>
+    Sub OpenPanel(ByVal panel As Form)
+        If panel.Parent.Visible Then Exit Sub
+        Dim tabs = MainForm().DockContainer1.Controls.OfType(Of FlowLayoutPanel).SelectMany(Function(strip) strip.Controls.OfType(Of Button))
+        tabs.Single(Function(tab) tab.Text = panel.Text).PerformClick()
+    End Sub
+
     ''' <summary>File > Создать on an empty, unchanged data set.</summary>
     Sub NewProject()
         DS.Clear()
