@@ -17,7 +17,8 @@ Module AllProjectModule
     Sub ComboBoxDrawItem(ByVal sender As ComboBox, ByVal e As DrawItemEventArgs, _
         Optional ByVal iconFolderPath As String = "")
         ' Spaces and dots are stripped so the item text matches a resource name, e.g. "Misc. Shop"
-        ' becomes "MiscShop". e.Index must point at an existing item.
+        ' becomes "MiscShop". An index of -1 (no item, e.g. an empty selection) draws nothing.
+        If e.Index < 0 Then Exit Sub
         Dim st As String = Replace(sender.Items(e.Index), " ", "")
         st = Replace(st, ".", "")
 

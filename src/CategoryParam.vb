@@ -33,7 +33,6 @@ Public Class CategoryParam
     End Sub
 
     Private Sub ComboBox1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox1.DrawItem
-        If e.Index < 0 Then Exit Sub
         e.DrawBackground()
         ComboBoxDrawItem(ComboBox1, e)
     End Sub

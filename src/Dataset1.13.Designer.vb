@@ -12,6 +12,7 @@ Partial Public Class DataSet1
             Me.columnSymbol_Id = New Global.System.Data.DataColumn("Symbol_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSymbol_Id)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("SymbolListKey1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = 1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true

@@ -48,6 +48,7 @@ Public Class NamesPanel
             SaveAttribute()
 
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit

@@ -10,6 +10,7 @@ Public Class ProjectForm
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TreeView1.Nodes.Add(dlg.row.ID & "#Group", "Группа " & dlg.row.ID)
         End If
+        dlg.Dispose()
     End Sub
 
     ''' <summary>

@@ -7,13 +7,13 @@ Public Class TextEditor
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             Dim newFontStyle As System.Drawing.FontStyle
             If RichTextBox1.SelectionFont.Bold Then
-                newFontStyle = FontStyle.Regular
+                newFontStyle = currentFont.Style And Not FontStyle.Bold
                 ToolStripButton1.Image = My.Resources.b_No
             Else
-                newFontStyle = FontStyle.Bold
+                newFontStyle = currentFont.Style Or FontStyle.Bold
                 ToolStripButton1.Image = My.Resources.b_Ok
             End If
-            ' Font is immutable, so a new one is built from the current family and size.
+            ' Font is immutable, so a new one is built from the current family, size and other styles.
             RichTextBox1.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
 
         End If
@@ -24,10 +24,10 @@ Public Class TextEditor
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             Dim newFontStyle As System.Drawing.FontStyle
             If RichTextBox1.SelectionFont.Italic Then
-                newFontStyle = FontStyle.Regular
+                newFontStyle = currentFont.Style And Not FontStyle.Italic
                 ToolStripButton2.Image = My.Resources.i_No
             Else
-                newFontStyle = FontStyle.Italic
+                newFontStyle = currentFont.Style Or FontStyle.Italic
                 ToolStripButton2.Image = My.Resources.i_Ok
             End If
             RichTextBox1.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
@@ -40,10 +40,10 @@ Public Class TextEditor
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             Dim newFontStyle As System.Drawing.FontStyle
             If RichTextBox1.SelectionFont.Underline Then
-                newFontStyle = FontStyle.Regular
+                newFontStyle = currentFont.Style And Not FontStyle.Underline
                 ToolStripButton3.Image = My.Resources.u_No
             Else
-                newFontStyle = FontStyle.Underline
+                newFontStyle = currentFont.Style Or FontStyle.Underline
                 ToolStripButton3.Image = My.Resources.u_Ok
             End If
             RichTextBox1.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
@@ -57,10 +57,10 @@ Public Class TextEditor
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             Dim newFontStyle As System.Drawing.FontStyle
             If RichTextBox1.SelectionFont.Strikeout Then
-                newFontStyle = FontStyle.Regular
+                newFontStyle = currentFont.Style And Not FontStyle.Strikeout
                 ToolStripButton4.Image = My.Resources.s_No
             Else
-                newFontStyle = FontStyle.Strikeout
+                newFontStyle = currentFont.Style Or FontStyle.Strikeout
                 ToolStripButton4.Image = My.Resources.s_Ok
             End If
             RichTextBox1.SelectionFont = New Font(currentFont.FontFamily, currentFont.Size, newFontStyle)
@@ -160,19 +160,9 @@ Public Class TextEditor
         ElseIf value.StartsWith("strike") Then
             value = "<strike>" & Mid(value, 8)
         End If
-        ' A piece holding "'" carries a hex-escaped byte. Empty parts from the space split restore
-        ' single spaces.
+        ' A piece holding "'" carries a hex-escaped byte, which may be followed by plain text.
         If value.IndexOf("'") > -1 Then
-            Dim res() As String = Split(value, " ", -1)
-            value = ""
-            For Each r As String In res
-                If r = "" Then
-                    value = value & " "
-                Else
-                    value = value & ConvertTo1251(r)
-                End If
-            Next
-            Return value
+            Return ConvertTo1251(value)
         End If
         Select Case value
             Case "par"
@@ -202,18 +192,19 @@ Public Class TextEditor
 
 
     ''' <summary>
-    ''' Reads the hex digits left after removing "'" as one byte, e.g. "'c0" gives 192, and decodes
-    ''' it with code page 1251. A bad or over-FF value makes ToByte throw, and the piece comes back
-    ''' wrapped in angle brackets.
+    ''' Reads the two hex digits after "'" as one byte, e.g. "'c0" gives 192, decodes it with code
+    ''' page 1251 and keeps the text around it, so "'e0, 7" gives "а, 7". A piece with no "'" or with
+    ''' bad digits makes ToByte or Mid throw, and the piece comes back wrapped in angle brackets.
     ''' </summary>
     Public Function ConvertTo1251(ByVal value As String) As String
         Try
             Dim bytes(0) As Byte
-            bytes(0) = Convert.ToByte(Replace(value, "'", ""), 16)
+            Dim p As Integer = InStr(value, "'")
+            bytes(0) = Convert.ToByte(Mid(value, p + 1, 2), 16)
 
             Dim myasciistring As [String] = Encoding.GetEncoding(1251).GetString(bytes, 0, 1)
 
-            Return myasciistring
+            Return Mid(value, 1, p - 1) & myasciistring & Mid(value, p + 3)
         Catch ex As Exception
             Return "<" & value & ">"
         End Try

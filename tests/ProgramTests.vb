@@ -99,17 +99,26 @@ Public Class ProgramTests
         Dim editor As New TextEditor
         editor.RichTextBox1.Text = "Ж"
         editor.RichTextBox1.SelectAll()
-        For Each toggle In {Tuple.Create(editor.ToolStripButton1, FontStyle.Bold), Tuple.Create(editor.ToolStripButton2, FontStyle.Italic), _
-                            Tuple.Create(editor.ToolStripButton3, FontStyle.Underline), Tuple.Create(editor.ToolStripButton4, FontStyle.Strikeout)}
+        Dim toggles = {Tuple.Create(editor.ToolStripButton1, FontStyle.Bold), Tuple.Create(editor.ToolStripButton2, FontStyle.Italic), _
+                       Tuple.Create(editor.ToolStripButton3, FontStyle.Underline), Tuple.Create(editor.ToolStripButton4, FontStyle.Strikeout)}
+        ' Each button adds or removes its own style and keeps the others.
+        Dim styles As FontStyle = FontStyle.Regular
+        For Each toggle In toggles
             toggle.Item1.PerformClick()
-            Assert.Equal(toggle.Item2, editor.RichTextBox1.SelectionFont.Style)
+            styles = styles Or toggle.Item2
+            Assert.Equal(styles, editor.RichTextBox1.SelectionFont.Style)
+        Next
+        For Each toggle In toggles
             toggle.Item1.PerformClick()
-            Assert.Equal(FontStyle.Regular, editor.RichTextBox1.SelectionFont.Style)
+            styles = styles And Not toggle.Item2
+            Assert.Equal(styles, editor.RichTextBox1.SelectionFont.Style)
         Next
         ' Mono's RichTextBox writes its own RTF, so the pieces of the RTF body that HTMLText reads
         ' are fed here as Windows writes them for a bold Cyrillic letter.
         Dim html As String = String.Join("", Split("b\'c6\b0\par", "\").Select(Function(piece) editor.GetHTMLsimbols(piece)))
         Assert.Equal("<b>Ж</b></p><p>", html)
+        ' A Cyrillic letter followed by punctuation, digits and words in the same piece.
+        Assert.Equal("Ж, 7a", editor.GetHTMLsimbols("'c6, 7a"))
         Assert.Equal("<zz>", editor.ConvertTo1251("zz"))
     End Sub
 
@@ -121,6 +130,15 @@ Public Class ProgramTests
         control.TextBox1.Text = "Музей"
         Assert.Equal("Музей", control.NameValue)
         Assert.Equal("Музей", control.ToolTip1.GetToolTip(control.TextBox1))
+    End Sub
+
+    <Fact>
+    Sub SymbolList_NewRowTakesTheNextId()
+        Dim data As New DataSet1
+        data.SymbolList.AddSymbolListRow(data.SymbolList.NewSymbolListRow())
+        data.SymbolList.AddSymbolListRow(data.SymbolList.NewSymbolListRow())
+        Assert.Equal(1, data.SymbolList.Rows(0)("ID"))
+        Assert.Equal(2, data.SymbolList.Rows(1)("ID"))
     End Sub
 
     <Fact>

@@ -113,6 +113,12 @@ Public Class ProjectTreeTests
         GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
             .Invoke(categoryPanel.ComboBox1, {EventArgs.Empty})
         Assert.Equal("Museum", DS.Category.Single().PredefinedSymbol)
+        ' With nothing chosen the list paints its box with index -1, which must draw no item.
+        categoryPanel.ComboBox1.SelectedIndex = -1
+        Using g As Graphics = Graphics.FromImage(New Bitmap(100, 20))
+            GetType(ComboBox).GetMethod("OnDrawItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(categoryPanel.ComboBox1, {New DrawItemEventArgs(g, categoryPanel.Font, New Rectangle(0, 0, 100, 20), -1, DrawItemState.None)})
+        End Using
     End Sub
 
     <Fact>
