@@ -39,7 +39,7 @@ Partial Class Form1
         Me.ContentPanel = New System.Windows.Forms.ToolStripContentPanel()
         Me.DockContainer1 = New Crom.Controls.Docking.DockContainer()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.GhbdtnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TestMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         Me.ContextMenuStrip1.SuspendLayout()
@@ -153,15 +153,15 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GhbdtnToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestMenuToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(131, 26)
         '
-        'GhbdtnToolStripMenuItem
+        'TestMenuToolStripMenuItem
         '
-        Me.GhbdtnToolStripMenuItem.Name = "GhbdtnToolStripMenuItem"
-        Me.GhbdtnToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
-        Me.GhbdtnToolStripMenuItem.Text = "Test menu"
+        Me.TestMenuToolStripMenuItem.Name = "TestMenuToolStripMenuItem"
+        Me.TestMenuToolStripMenuItem.Size = New System.Drawing.Size(130, 22)
+        Me.TestMenuToolStripMenuItem.Text = "Test menu"
         '
         'Form1
         '
@@ -197,7 +197,7 @@ Partial Class Form1
     Friend WithEvents DockContainer1 As Crom.Controls.Docking.DockContainer
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents GhbdtnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents СодатьToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -61,7 +61,7 @@ Public Class Form1
         currentForm = sender
     End Sub
 
-    Private Sub GhbdtnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GhbdtnToolStripMenuItem.Click
+    Private Sub TestMenuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestMenuToolStripMenuItem.Click
         'Контекстное меню здесь можно писать операторы для меню, которое появляется в случаи нажатия ПКМ на форму
         MsgBox("Функция в разработке")
     End Sub
