@@ -71,10 +71,10 @@ Public Class Form1
         If DS.HasChanges() = True Then
             Select Case MsgBox("Данные проекта были изменены." & vbCrLf & "Сохранить проект?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, Nothing)
                 ' Cancel leaves the data as it is and adds no new row.
-                Case Is = MsgBoxResult.Cancel
+                Case MsgBoxResult.Cancel
                     Exit Sub
                 Case MsgBoxResult.Yes
-                Case Is = MsgBoxResult.No
+                Case MsgBoxResult.No
                     ' Clearing and then accepting leaves every table empty with HasChanges false,
                     ' so the next new project is not treated as unsaved.
                     DS.Clear()

@@ -6,7 +6,6 @@ Public Class NamesPanel
         End Get
         Set(ByVal value As Integer)
             Dim it As DataSet1.LStringRow() = Nothing
-            Dim ite As DataSet1.LStringRow = Nothing
             Dim i As Integer
             Id = value
             it = DS.LString.Select("Name_Id=" & Id)

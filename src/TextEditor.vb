@@ -68,7 +68,6 @@ Public Class TextEditor
     End Sub
 
     Private Sub RichTextBox1_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RichTextBox1.SelectionChanged
-        Const yes As Boolean = True
         ' SelectionFont is Nothing when the selection mixes fonts, so the button images stay as
         ' they are.
         If RichTextBox1.SelectionFont Is Nothing Then
@@ -76,22 +75,22 @@ Public Class TextEditor
         End If
         If Not RichTextBox1.SelectionFont.Bold Then
             ToolStripButton1.Image = My.Resources.b_No
-        ElseIf RichTextBox1.SelectionFont.Bold = yes Then
+        Else
             ToolStripButton1.Image = My.Resources.b_Ok
         End If
         If Not RichTextBox1.SelectionFont.Italic Then
             ToolStripButton2.Image = My.Resources.i_No
-        ElseIf RichTextBox1.SelectionFont.Italic = yes Then
+        Else
             ToolStripButton2.Image = My.Resources.i_Ok
         End If
         If Not RichTextBox1.SelectionFont.Underline Then
             ToolStripButton3.Image = My.Resources.u_No
-        ElseIf RichTextBox1.SelectionFont.Underline = yes Then
+        Else
             ToolStripButton3.Image = My.Resources.u_Ok
         End If
         If Not RichTextBox1.SelectionFont.Strikeout Then
             ToolStripButton4.Image = My.Resources.s_No
-        ElseIf RichTextBox1.SelectionFont.Strikeout = yes Then
+        Else
             ToolStripButton4.Image = My.Resources.s_Ok
         End If
     End Sub
@@ -142,7 +141,7 @@ Public Class TextEditor
         If value.StartsWith("fs17 ") Then
             value = Mid(value, 6)
         ElseIf value.StartsWith("f1") Then
-            value = "" & Mid(value, 4)
+            value = Mid(value, 4)
         ElseIf value.StartsWith("b0") Then
             value = "</b>" & Mid(value, 4)
         ElseIf value.StartsWith("b") Then
@@ -202,9 +201,9 @@ Public Class TextEditor
             Dim p As Integer = InStr(value, "'")
             bytes(0) = Convert.ToByte(Mid(value, p + 1, 2), 16)
 
-            Dim myasciistring As [String] = Encoding.GetEncoding(1251).GetString(bytes, 0, 1)
+            Dim letter As String = Encoding.GetEncoding(1251).GetString(bytes, 0, 1)
 
-            Return Mid(value, 1, p - 1) & myasciistring & Mid(value, p + 3)
+            Return Mid(value, 1, p - 1) & letter & Mid(value, p + 3)
         Catch ex As Exception
             Return "<" & value & ">"
         End Try
